@@ -1,0 +1,53 @@
+Imports System.Reflection
+
+Public Class SantaWindowTests
+    Inherits FormTest
+
+    Private Shared Function DaysTillChristmas() As String
+        Return Fix((New Date(Today.Year, 12, 25) - Now).TotalDays) & " days till Christmas!"
+    End Function
+
+    <Fact>
+    Public Sub StartShowsSantaWithTheCountdownAndPlaysTheIntro()
+        Dim app As New My.MyApplication()
+        GetType(My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
+        Dim santa = CType(GetType(My.MyApplication).GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app), Form)
+        Assert.Same(My.Forms.Form1, santa)
+
+        santa.Show()
+
+        Assert.Equal(DaysTillChristmas(), My.Forms.Form1.lblDays.Text)
+        Assert.NotNull(My.Forms.Form1.PictureBox1.Image)
+        Assert.Equal("Music\intro.wav", PlayerUrl)
+    End Sub
+
+    <Fact>
+    Public Sub TimerTickBringsTheCountdownUpToDate()
+        Dim santa = ShowSanta()
+        santa.lblDays.Text = "52 days till christmas"
+
+        Raise(santa.Timer1, "Tick", EventArgs.Empty)
+
+        Assert.Equal(DaysTillChristmas(), santa.lblDays.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DraggingSantaMovesTheWindowWithThePointerUntilReleased()
+        Dim santa = ShowSanta()
+        santa.Location = New Point(200, 100)
+        Cursor.Position = New Point(250, 160)
+
+        Raise(santa.PictureBox1, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 50, 57, 0))
+        Cursor.Position = New Point(400, 300)
+        Raise(santa.PictureBox1, "MouseMove", New MouseEventArgs(MouseButtons.Left, 0, 200, 197, 0))
+
+        Assert.Equal(New Point(350, 240), santa.Location)
+        Assert.False(santa.Label1.Visible)
+
+        Raise(santa.PictureBox1, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 200, 197, 0))
+        Cursor.Position = New Point(500, 500)
+        Raise(santa.PictureBox1, "MouseMove", New MouseEventArgs(MouseButtons.None, 0, 150, 260, 0))
+
+        Assert.Equal(New Point(350, 240), santa.Location)
+    End Sub
+End Class
