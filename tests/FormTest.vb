@@ -26,6 +26,11 @@ Public MustInherit Class FormTest
         Return My.Forms.Form1
     End Function
 
+    Protected Shared Function OpenSilentNight(santa As Form1) As frmSilentNight
+        santa.SilentNightToolStripMenuItem.PerformClick()
+        Return My.Forms.frmSilentNight
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For i = Application.OpenForms.Count - 1 To 0 Step -1
             Application.OpenForms(i).Close()
