@@ -50,4 +50,34 @@ Public Class SantaWindowTests
 
         Assert.Equal(New Point(350, 240), santa.Location)
     End Sub
+
+
+    <Fact>
+    Public Sub MedleyItemsCloseTheCarolWindowAndPlayTheMedleys()
+        Dim santa = ShowSanta()
+        Dim carol = OpenSilentNight(santa)
+
+        santa.ToolStripMenuItem1.PerformClick()
+        Assert.True(carol.IsDisposed)
+        Assert.Equal("Music\medley123.mid", PlayerUrl)
+
+        santa.ToolStripMenuItem5.PerformClick()
+        Assert.Equal("Music\medley-piano.mid", PlayerUrl)
+    End Sub
+
+
+
+    <Fact>
+    Public Sub EndProgramClosesEveryWindow()
+        Dim santa = My.Forms.Form1
+        Dim player = My.Forms.frmPlayMusic
+        santa.Show()
+        Dim carol = OpenSilentNight(santa)
+
+        santa.ExitThisProgramToolStripMenuItem.PerformClick()
+
+        Assert.True(carol.IsDisposed)
+        Assert.True(player.IsDisposed)
+        Assert.True(santa.IsDisposed)
+    End Sub
 End Class
