@@ -51,6 +51,15 @@ Public Class SantaWindowTests
         Assert.Equal(New Point(350, 240), santa.Location)
     End Sub
 
+    <Fact>
+    Public Sub DoubleClickOnSantaStopsTheMusic()
+        Dim santa = ShowSanta()
+        Assert.Equal("Music\intro.wav", PlayerUrl)
+
+        Raise(santa.PictureBox1, "DoubleClick", EventArgs.Empty)
+
+        Assert.Equal("Music\_nosound.wav", PlayerUrl)
+    End Sub
 
     <Fact>
     Public Sub MedleyItemsCloseTheCarolWindowAndPlayTheMedleys()
@@ -65,7 +74,27 @@ Public Class SantaWindowTests
         Assert.Equal("Music\medley-piano.mid", PlayerUrl)
     End Sub
 
+    <Fact>
+    Public Sub VideoItemClosesTheCarolWindowAndOpensTheVideo()
+        Dim santa = ShowSanta()
+        Dim carol = OpenSilentNight(santa)
 
+        santa.ToolStripMenuItem23.PerformClick()
+
+        Assert.True(carol.IsDisposed)
+        Assert.True(santa.rc > 32)
+    End Sub
+
+    <Fact>
+    Public Sub SiteItemOpensTheSiteAndLeavesTheCarolWindowOpen()
+        Dim santa = ShowSanta()
+        Dim carol = OpenSilentNight(santa)
+
+        santa.ToolStripMenuItem21.PerformClick()
+
+        Assert.True(santa.rc > 32)
+        Assert.True(carol.Visible)
+    End Sub
 
     <Fact>
     Public Sub EndProgramClosesEveryWindow()
