@@ -52,6 +52,7 @@ Public Class Form1
         ' a shortcut while the Windows key is held down.
         keybd_event(VK_LWIN, 0, 0, 0)
         keybd_event(77, 0, 0, 0)
+        keybd_event(77, 0, KEYEVENTF_KEYUP, 0)
         keybd_event(VK_LWIN, 0, KEYEVENTF_KEYUP, 0)
     End Sub
 
@@ -158,10 +159,10 @@ Public Class Form1
     Private Sub Days()
         Dim xmas As Date
         Dim xyear As Single
-        ' The year is taken from today, so after 25 December the count goes negative until the new
-        ' year begins.
+        ' The year is taken from today; after 25 December the count runs to next year's Christmas.
         xyear = Year(Today)
         xmas = DateSerial(CInt(xyear), 12, 25)
+        If xmas < Today Then xmas = DateSerial(CInt(xyear) + 1, 12, 25)
         ' The count runs from Now rather than Today, so the time of day is part of the difference.
         lblDays.Text = DateDiff(DateInterval.Day, Now, xmas) & " days till Christmas!"
     End Sub

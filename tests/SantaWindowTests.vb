@@ -4,7 +4,9 @@ Public Class SantaWindowTests
     Inherits FormTest
 
     Private Shared Function DaysTillChristmas() As String
-        Return Fix((New Date(Today.Year, 12, 25) - Now).TotalDays) & " days till Christmas!"
+        Dim xmas = New Date(Today.Year, 12, 25)
+        If xmas < Today Then xmas = xmas.AddYears(1)
+        Return Fix((xmas - Now).TotalDays) & " days till Christmas!"
     End Function
 
     <Fact>
