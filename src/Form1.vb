@@ -37,7 +37,7 @@ Public Class Form1
         Days()
     End Sub
 
-    Sub play(ByVal xxx As String)
+    Sub play(ByVal fileName As String)
 
     End Sub
 

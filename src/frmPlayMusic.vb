@@ -4,13 +4,13 @@ Public Class frmPlayMusic
     Public Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
     End Sub
 
-    Sub playMusic(xxx As String)
+    Sub playMusic(fileName As String)
         Call stopMusic()
         ' Only "intro.wav" keeps its given extension; every other name gets ".mid" appended.
-        If (xxx = "intro.wav") Then
-            AxWindowsMediaPlayer1.URL = "Music\" & xxx
+        If (fileName = "intro.wav") Then
+            AxWindowsMediaPlayer1.URL = "Music\" & fileName
         Else
-            AxWindowsMediaPlayer1.URL = "Music\" & xxx & ".mid"
+            AxWindowsMediaPlayer1.URL = "Music\" & fileName & ".mid"
         End If
 
     End Sub
