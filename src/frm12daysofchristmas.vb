@@ -12,8 +12,8 @@ Public Class frm12daysofchristmas
     Private Sub frm12daysofchristmas_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         ' Set before Show so it opens beside this window. With Left 100 and Width 700, it goes at
         ' 832.
-        Form1.Left() = Left + Width + 32
-        Form1.Top() = Top + text1.Top + 16
+        Form1.Left = Left + Width + 32
+        Form1.Top = Top + text1.Top + 16
         Form1.Show()
         Form1.TopMost = True
     End Sub

@@ -10,8 +10,8 @@ Public Class frmawayinamanger
     End Sub
 
     Private Sub frmawayinamanger_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
-        Form1.Left() = Left + Width + 32
-        Form1.Top() = Top + text1.Top + 16
+        Form1.Left = Left + Width + 32
+        Form1.Top = Top + text1.Top + 16
         ' Shown only after its spot is set: 32 px past the right edge, 16 px below the lyrics box
         ' top.
         Form1.Show()

@@ -9,9 +9,9 @@ Public Class frmdeckthehall
     End Sub
 
     Private Sub frmdeckthehall_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
-        Form1.Left() = Left + Width + 32
+        Form1.Left = Left + Width + 32
         ' Left and Top are set before Show so it first appears in place.
-        Form1.Top() = Top + text1.Top + 16
+        Form1.Top = Top + text1.Top + 16
         Form1.Show()
         ' TopMost is set after Show and keeps it above this lyric window.
         Form1.TopMost = True

@@ -12,8 +12,8 @@ Public Class frmfirstnoel
     End Sub
 
     Private Sub frmfirstnoel_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
-        Form1.Left() = Left + Width + 32
-        Form1.Top() = Top + text1.Top + 16
+        Form1.Left = Left + Width + 32
+        Form1.Top = Top + text1.Top + 16
         Form1.Show()
         Form1.TopMost = True
     End Sub
