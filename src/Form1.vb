@@ -158,11 +158,11 @@ Public Class Form1
     End Sub
     Private Sub Days()
         Dim xmas As Date
-        Dim xyear As Single
+        Dim xyear As Integer
         ' The year is taken from today; after 25 December the count runs to next year's Christmas.
         xyear = Year(Today)
-        xmas = DateSerial(CInt(xyear), 12, 25)
-        If xmas < Today Then xmas = DateSerial(CInt(xyear) + 1, 12, 25)
+        xmas = DateSerial(xyear, 12, 25)
+        If xmas < Today Then xmas = DateSerial(xyear + 1, 12, 25)
         ' The count runs from Now rather than Today, so the time of day is part of the difference.
         lblDays.Text = DateDiff(DateInterval.Day, Now, xmas) & " days till Christmas!"
     End Sub
